@@ -1,22 +1,24 @@
 Imports Samp0602
 
 Public Class Samp0602Tests
-    Implements IDisposable
+    Inherits SampleTests
 
     Private ReadOnly form As New frmSamp0602()
 
-    Public Sub New()
-        ResetDatabase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        p_odpConn.Close()
+    <Fact>
+    Public Sub LogonLoadsEmp()
+        LoadsEmp(form, form.dsEmp, form.mnuFileExit, LogOn("tiger"))
     End Sub
 
     <Fact>
-    Public Sub LogonLoadsEmp()
-        Run(form, LogOn("tiger"), Function() form.dsEmp.Tables.Count = 1)
-        Assert.Equal(6, form.dsEmp.Tables(0).Rows.Count)
+    Public Sub SavesEdits()
+        Driver.SavesEdits(form, form.dsEmp, form.mnuFileSave, form.mnuFileExit, LogOn("tiger"))
+    End Sub
+
+    <Fact>
+    Public Sub LogonCancelLeavesGridEmpty()
+        Run(form, LogOn("", button:="cmdCancel"), Click(form, form.mnuFileExit))
+        Assert.Empty(form.dsEmp.Tables)
     End Sub
 
 End Class

@@ -1,33 +1,34 @@
 Imports Samp0611
 
 Public Class Samp0611Tests
-    Implements IDisposable
+    Inherits SampleTests
 
     Private ReadOnly form As New frmSamp0611()
 
-    Public Sub New()
-        ResetDatabase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        p_odpConn.Close()
+    <Fact>
+    Public Sub LogonLoadsEmp()
+        LoadsEmp(form, form.dsEmp, form.mnuFileExit, LogOn("tiger"))
     End Sub
 
     <Fact>
-    Public Sub LogonLoadsEmp()
-        Run(form, LogOn("tiger"), Function() form.dsEmp.Tables.Count = 1)
-        Assert.Equal(6, form.dsEmp.Tables("EMP").Rows.Count)
+    Public Sub SavesEdits()
+        Driver.SavesEdits(form, form.dsEmp, form.mnuFileSave, form.mnuFileExit, LogOn("tiger"))
+    End Sub
+
+    <Fact>
+    Public Sub LogonCancelLeavesGridEmpty()
+        Run(form, LogOn("", button:="cmdCancel"), Click(form, form.mnuFileExit))
+        Assert.Empty(form.dsEmp.Tables)
     End Sub
 
     <Fact>
     Public Sub WrongLogonShowsErrorAndLeavesDialogOpen()
         Dim shown As New List(Of String)
-        Run(form, LogOn("wrong"), Answer(shown), LogOn("tiger", "NOSUCH.EXAMPLE"), Answer(shown),
-            LogOn("tiger"), Function() form.dsEmp.Tables.Count = 1)
+        LoadsEmp(form, form.dsEmp, form.mnuFileExit,
+                 LogOn("wrong"), Answer(shown), LogOn("tiger", "NOSUCH.EXAMPLE"), Answer(shown), LogOn("tiger"))
         Assert.Equal(2, shown.Count)
         Assert.StartsWith("Logon ODP.NET: Access denied for user 'scott'", shown(0))
         Assert.Equal("Logon ODP.NET: ORA-12154: TNS:could not resolve the connect identifier specified", shown(1))
-        Assert.Equal(6, form.dsEmp.Tables("EMP").Rows.Count)
     End Sub
 
 End Class

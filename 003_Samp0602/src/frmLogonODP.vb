@@ -41,6 +41,8 @@ Partial Public Class frmLogonODP
             p_odpConn.ConnectionString = l_strConn
             ' オープン
             p_odpConn.Open()
+            ' 06-03 opens its own connection with the same string
+            p_strConn = l_strConn
             ' ログオン成功であることを設定
             Me.DialogResult = DialogResult.OK
             Me.Close()

@@ -211,6 +211,7 @@ Partial Public Class frmSamp0602
         '
         'odpCmdUpd
         '
+        Me.odpCmdUpd.BindByName = True
         Me.odpCmdUpd.CommandText = "UPDATE EMP SET EMPNO=:1, ENAME=:2, JOB=:3, MGR=:4, HIREDATE=:5, SAL=:6, COMM=:7, " & _
         "DEPTNO=:8 WHERE EMPNO=:9 AND (ENAME    = :10 OR (:10 IS NULL AND ENAME IS " & _
             "NULL)) AND (JOB      = :11 OR (:11 IS NULL AND JOB IS NULL)) AND (MGR      =" & _
