@@ -1,7 +1,8 @@
 ' Stand-in for System.Data.OracleClient, which needs Oracle's native client: the classes and
 ' members that the samples call, handing every statement on to MariaDB through MySqlConnector.
 ' The net service name is looked up in tnsnames.ora (TNS_ADMIN, else beside the program), and
-' the user's schema is the database of that name.
+' the user's schema is the database of that name. The user name is taken in any case, as Oracle
+' takes it; the password is not.
 Imports System.Data.Common
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -49,7 +50,7 @@ Namespace Global.System.Data.OracleClient
         Public Overrides Sub Open()
             Dim given As New DbConnectionStringBuilder() With {.ConnectionString = ConnectionString}
             Dim target As MySqlConnectionStringBuilder = Resolve(Setting(given, "Data Source"))
-            target.UserID = Setting(given, "User Id")
+            target.UserID = Setting(given, "User Id").ToLowerInvariant()
             target.Password = Setting(given, "Password")
             target.Database = target.UserID.ToUpperInvariant()
             m_conn.ConnectionString = target.ConnectionString

@@ -95,7 +95,7 @@ Friend Module Driver
         Return Function()
                    Dim dialog As Form = OpenForm("frmLogonODP")
                    If dialog Is Nothing Then Return False
-                   dialog.Controls("txtUserID").Text = "scott"
+                   dialog.Controls("txtUserID").Text = "SCOTT"
                    dialog.Controls("txtPasswd").Text = password
                    dialog.Controls("txtService").Text = service
                    Later(dialog, AddressOf CType(dialog.Controls(button), Button).PerformClick)
