@@ -34,9 +34,12 @@ Partial Public Class frmLogonODP
             ' カーソルを砂時計に変更する
             Me.Cursor = Cursors.WaitCursor()
             ' ODP.NETのコネクション文字列を設定する
-            l_strConn = "Data Source=" & Trim(txtService.Text) & _
-             ";User ID=" & Trim(txtUserID.Text) & _
-             ";Password=" & Trim(txtPasswd.Text)
+            ' The builder quotes each value, so a ';' or '=' typed in one never starts another keyword
+            Dim l_csbConn As New System.Data.Common.DbConnectionStringBuilder()
+            l_csbConn("Data Source") = Trim(txtService.Text)
+            l_csbConn("User ID") = Trim(txtUserID.Text)
+            l_csbConn("Password") = Trim(txtPasswd.Text)
+            l_strConn = l_csbConn.ConnectionString
             ' コネクション文字列
             p_odpConn.ConnectionString = l_strConn
             ' オープン
