@@ -25,9 +25,6 @@ Partial Public Class frmLogonODP
         'Oracleへ接続し、p_odpConnオブジェクトにコネクション情報を保持する
         'エラー時にはメッセージボックスにエラー情報を表示する
         Dim l_strConn As String
-        l_strConn = "Data Source=" & txtService.Text.Trim & _
-                    ";User ID=" & txtUserID.Text.Trim & _
-                    ";Password=" & txtPasswd.Text.Trim
 
         ' Any failure leaves the dialog open for another try, and the cursor is always restored.
         Try
