@@ -30,8 +30,6 @@ Partial Public Class frmSamp0601
         '-------------------------------------------------------------
         Dim frmLogOn As Form = New frmLogonODP()
 
-        Dim RetVal As MsgBoxResult
-
         Try
             ' ロード処理が再度発生しないようタイマーを停止
             tmrLoad.Enabled = False
